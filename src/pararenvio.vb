@@ -39,11 +39,11 @@ Public Class pararenvio
 
             objWriter2.Close() 'Fecha o arquivo de listas 
 
-            ' Reached only if both files were written; any exception lands in the empty Catch,
-            ' leaving the boxes cleared with no restart.
+            ' Reached only if both files were written; otherwise the Catch shows the error.
             Application.Restart() 'Reinicia o programa 
 
         Catch ex As Exception
+            MsgBox("Erro ao apagar os dados: " & ex.Message) 'Avisa que os arquivos não foram salvos
         End Try
     End Sub
 End Class

@@ -21,13 +21,14 @@ Public Class pararenvioTests
         Form1.ListBox_Emails_Capturados.Items.Add("a@b.com")
         AppDomain.CurrentDomain.SetData("antes", Contagens())
         pararenvio.Show()
+        Form1.BeginInvoke(New Action(Sub() Application.OpenForms(2).Close())) 'Fecha o aviso do Catch
         pararenvio.Button1.PerformClick()
         AppDomain.CurrentDomain.SetData("depois", Contagens())
     End Sub
 
     <Fact>
     Public Sub Ok_apaga_as_listas_e_os_arquivos()
-        ' Em outro dominio o Restart lança NotSupportedException, que o Catch do botão pega
+        ' Em outro dominio o Restart lança NotSupportedException, que o Catch do botão mostra
         Dim dominio = AppDomain.CreateDomain("ok", Nothing, AppDomain.CurrentDomain.SetupInformation)
         dominio.DoCallBack(AddressOf ClicaOk)
         Assert.Equal({2, 1, 3}, dominio.GetData("antes"))
